@@ -5,7 +5,7 @@
 Public Class SizeableDraggable
 
     'This variable is used to define the area where the user can trigger the resizing event
-    Private MouseResizeBorderWidth As Integer
+    Private MouseResizeBorderWidth As Integer = 8
     'This variable is used to identify with area has been triggered, passing by the border
     Private MouseResizePosition As Integer
     'These are used to determine to position of the mouse when clicking on the control
@@ -17,7 +17,7 @@ Public Class SizeableDraggable
 #Region "Functions to handle events"
 
     ' This function will handle the resizing of the control
-    Private Sub BorderMouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub BorderMouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles MyBase.MouseMove
 
         ' Showing the information on the Labels
         Label1.Text = "PosIndex: " + Me.MouseResizePosition.ToString
@@ -197,7 +197,7 @@ Public Class SizeableDraggable
     ' BorderMouseMove
 
     ' This function will register we pressed the mouse button
-    Private Sub BorderMouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub BorderMouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles MyBase.MouseDown
 
         ' While this is True, moves resize the control instead of picking a zone.
         MouseResizeClicked = True
@@ -206,7 +206,7 @@ Public Class SizeableDraggable
     End Sub
 
     ' This function will register we released the mouse button
-    Private Sub BorderMouseRelease(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub BorderMouseRelease(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles MyBase.MouseUp
 
         ' Clearing the flag returns moves to zone detection.
         MouseResizeClicked = False
@@ -218,7 +218,7 @@ Public Class SizeableDraggable
     ''' Centres the inner panel, then keeps it at least the border width from the left and top
     ''' edges.
     ''' </summary>
-    Private Sub RepositionOfThePanel(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub RepositionOfThePanel(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Resize
         ' The / result is a Double that is rounded when stored. Example: a 124x120 control and a
         ' 90x32 panel give Left 17 and Top 44.
         Panel1.Left = Me.Width / 2 - Panel1.Width / 2
