@@ -23,6 +23,8 @@ Public Class SizeableDraggable
         Label1.Text = "PosIndex: " + Me.MouseResizePosition.ToString
         ' These show values from the previous move, because the zone is updated below.
         Label2.Text = "MouseBtn: " + Me.MouseResizeClicked.ToString
+        ' The mouse position in the parent, which stays put when the control moves during a drag.
+        Dim MouseResizeCurrentPos As Point = e.Location + New Size(Me.Location)
 
         ' Checking if the user is clicking on the control
         If MouseResizeClicked = False Then
@@ -91,6 +93,9 @@ Public Class SizeableDraggable
                 Cursor.Current = Cursors.Arrow
                 MouseResizePosition = 0
             End If
+
+            ' Keep Updating the current mouse position
+            MouseResizeStartingPos = MouseResizeCurrentPos
         Else
             'Resizing code comes here
             Dim MouseResizeChangeRate As [Point] = New Point(0, 0)
@@ -99,7 +104,9 @@ Public Class SizeableDraggable
             ' The start point is reset after every move, so this is a per-event step. Example:
             ' (10,10) to (14,13) gives (-4,-3), and the southeast case adds 4 to the width and 3
             ' to the height.
-            MouseResizeChangeRate = MouseResizeStartingPos - e.Location
+            MouseResizeChangeRate = MouseResizeStartingPos - MouseResizeCurrentPos
+            ' Updated before resizing, so a move handled inside DoEvents starts from this point.
+            MouseResizeStartingPos = MouseResizeCurrentPos
             ' The zone picked before the button went down is kept for the whole drag, even if the
             ' mouse leaves that border.
             Select Case MouseResizePosition
@@ -190,9 +197,6 @@ Public Class SizeableDraggable
             ' second.
             Threading.Thread.Sleep(50)
         End If
-
-        ' Keep Updating the current mouse position
-        MouseResizeStartingPos = e.Location
     End Sub
     ' BorderMouseMove
 

@@ -50,15 +50,29 @@ Public Class SizeableDraggableTests
         control.MoveTo(2, 2)
         control.Press(2, 2)
         control.MoveTo(-8, -8)
+        ' The control has moved under the mouse, so the same client point is 10 pixels further.
+        control.MoveTo(-8, -8)
         control.Release(-8, -8)
-        Assert.Equal(New Rectangle(121, 137, 144, 140), control.Bounds)
+        Assert.Equal(New Rectangle(111, 127, 154, 150), control.Bounds)
 
         ' Released: moves pick zones again and resize nothing.
         control.MoveTo(60, 60)
         control.MoveTo(60, 60)
         Assert.Equal("PosIndex: 0", control.Label1.Text)
         Assert.Equal("MouseBtn: False", control.Label2.Text)
-        Assert.Equal(New Rectangle(121, 137, 144, 140), control.Bounds)
+        Assert.Equal(New Rectangle(111, 127, 154, 150), control.Bounds)
+    End Sub
+
+    <Fact>
+    Public Sub MoveQueuedDuringDragIsAppliedOnce()
+        Dim control As New MouseDriven With {.Bounds = New Rectangle(100, 100, 124, 120)}
+        control.CreateControl()
+        control.MoveTo(2, 60)
+        control.Press(2, 60)
+        ' The next move waits in the queue and is handled inside the west step's DoEvents.
+        control.BeginInvoke(Sub() control.MoveTo(-8, 60))
+        control.MoveTo(-8, 60)
+        Assert.Equal(New Rectangle(80, 100, 144, 120), control.Bounds)
     End Sub
 
     <Fact>
