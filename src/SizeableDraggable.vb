@@ -98,13 +98,11 @@ Public Class SizeableDraggable
             MouseResizeStartingPos = MouseResizeCurrentPos
         Else
             'Resizing code comes here
-            Dim MouseResizeChangeRate As [Point] = New Point(0, 0)
-
             ' Previous point minus current point, so dragging right or down gives negative values.
             ' The start point is reset after every move, so this is a per-event step. Example:
             ' (10,10) to (14,13) gives (-4,-3), and the southeast case adds 4 to the width and 3
             ' to the height.
-            MouseResizeChangeRate = MouseResizeStartingPos - MouseResizeCurrentPos
+            Dim MouseResizeChangeRate As Point = MouseResizeStartingPos - MouseResizeCurrentPos
             ' Updated before resizing, so a move handled inside DoEvents starts from this point.
             MouseResizeStartingPos = MouseResizeCurrentPos
             ' The zone picked before the button went down is kept for the whole drag, even if the
