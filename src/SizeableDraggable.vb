@@ -115,7 +115,6 @@ Public Class SizeableDraggable
                     Cursor.Current = Cursors.PanSE
                     Me.Width = Me.Width - MouseResizeChangeRate.X
                     Me.Height = Me.Height - MouseResizeChangeRate.Y
-                    Exit Select
 
                 Case 2
                     ' ===========================================================
@@ -130,7 +129,6 @@ Public Class SizeableDraggable
                     Me.Left = Me.Left - MouseResizeChangeRate.X
                     ' Lets pending messages, such as repaints, run before the next step.
                     Application.DoEvents()
-                    Exit Select
 
                 Case 3
                     ' ===========================================================
@@ -138,7 +136,6 @@ Public Class SizeableDraggable
                     ' ===========================================================
                     Cursor.Current = Cursors.PanSouth
                     Me.Height = Me.Height - MouseResizeChangeRate.Y
-                    Exit Select
 
                 Case 4
                     ' ===========================================================
@@ -149,7 +146,6 @@ Public Class SizeableDraggable
                     ' Top and height change by opposite amounts, so the bottom edge stays put.
                     Me.Height = Me.Height + MouseResizeChangeRate.Y
                     Me.Top = Me.Top - MouseResizeChangeRate.Y
-                    Exit Select
 
                 Case 5
                     ' ===========================================================
@@ -161,7 +157,6 @@ Public Class SizeableDraggable
                     Me.Width = Me.Width + MouseResizeChangeRate.X
                     Me.Height = Me.Height - MouseResizeChangeRate.Y
                     Me.Left = Me.Left - MouseResizeChangeRate.X
-                    Exit Select
 
                 Case 6
                     ' ===========================================================
@@ -169,7 +164,6 @@ Public Class SizeableDraggable
                     ' ===========================================================
                     Cursor.Current = Cursors.PanEast
                     Me.Width = Me.Width - MouseResizeChangeRate.X
-                    Exit Select
 
                 Case 7
                     ' ===========================================================
@@ -179,7 +173,6 @@ Public Class SizeableDraggable
                     Me.Width = Me.Width + MouseResizeChangeRate.X
                     Me.Left = Me.Left - MouseResizeChangeRate.X
                     Application.DoEvents()
-                    Exit Select
 
                 Case 8
                     ' ===========================================================
@@ -189,7 +182,6 @@ Public Class SizeableDraggable
                     Me.Height = Me.Height + MouseResizeChangeRate.Y
                     Me.Top = Me.Top - MouseResizeChangeRate.Y
                     Application.DoEvents()
-                    Exit Select
             End Select
             ' Each resize step blocks the UI thread for 50 ms, capping steps at about 20 per
             ' second.
