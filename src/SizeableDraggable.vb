@@ -191,7 +191,7 @@ Public Class SizeableDraggable
     ' BorderMouseMove
 
     ' This function will register we pressed the mouse button
-    Private Sub BorderMouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles MyBase.MouseDown
+    Private Sub BorderMousePress(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles MyBase.MouseDown
 
         ' While this is True, moves resize the control instead of picking a zone.
         MouseResizeClicked = True
